@@ -14,10 +14,12 @@ Public Partial Class MainForm
 		' in reverse, follow them. The root of a perfect square is added once.
 		Dim partners As New List(Of Long)
 		Dim divisor As Long = 1
-		Do While divisor <= number \ divisor
-			If number Mod divisor = 0 Then
+		Do
+			Dim partner As Long = number \ divisor
+			If divisor > partner Then Exit Do
+			If divisor * partner = number Then
 				lstFactors.Items.Add(divisor)
-				If divisor <> number \ divisor Then partners.Insert(0, number \ divisor)
+				If divisor <> partner Then partners.Insert(0, partner)
 			End If
 			divisor += 1
 		Loop
